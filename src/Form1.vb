@@ -3,6 +3,21 @@ Namespace Swift_Select_Tag_Generator
 ''' Main window: a pre-made or typed list and a field name go in, and HTML select markup comes out.
 ''' </summary>
 Public Class Form1
+    Private selectname As String
+    Private nums As String
+    Private Counter As Integer
+    Private htmlWindow As Swift_Select_Tag_Generator.Form2
+
+    ''' <summary>
+    ''' The one HTML window, made anew when there is none yet or the user has closed it.
+    ''' </summary>
+    Private ReadOnly Property Form2 As Swift_Select_Tag_Generator.Form2
+        Get
+            If htmlWindow Is Nothing OrElse htmlWindow.IsDisposed Then htmlWindow = New Swift_Select_Tag_Generator.Form2()
+            Return htmlWindow
+        End Get
+    End Property
+
     ''' <summary>
     ''' Fills TextBox1 with one entry per line for the chosen list and TextBox2 with a suggested
     ''' field name. Hand edits in both boxes are overwritten on each selection.
@@ -685,10 +700,11 @@ Public Class Form1
         ' below. An empty box becomes just "^^", which yields one option with an empty value and
         ' empty text.
         soutput = nums & vbNewLine
-        ' Items are split only on the CR LF pair that vbNewLine stands for, which is what Enter
-        ' puts in the multiline box. A bare LF, as some pasted text has, stays inside one item.
+        ' Items are split on the CR LF pair that vbNewLine stands for, which is what Enter puts in
+        ' the multiline box on Windows, and on a bare LF, which Enter puts there under Mono.
         ' Two carets typed by the user also split an item, because the marker is not escaped.
         soutput = soutput.Replace(vbNewLine, "^^")
+        soutput = soutput.Replace(vbLf, "^^")
         ' The six-caret pass must run before the four-caret pass. Together they fold two, three or
         ' four line breaks in a row into one, so up to three blank lines between items give no
         ' empty option. For example, "A^^^^^^^^B" becomes "A^^^^B" and then "A^^B".
