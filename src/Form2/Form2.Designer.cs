@@ -1,4 +1,3 @@
-using System;
 using Microsoft.VisualBasic.CompilerServices;
 namespace Swift_Select_Tag_Generator;
 
@@ -125,14 +124,11 @@ public partial class Form2 : System.Windows.Forms.Form
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
         set
         {
-            EventHandler val = Button1_Click;
-            var withBlock = _Button1;
-            if (withBlock is object)
-                withBlock.Click -= val;
+            if (_Button1 is not null)
+                _Button1.Click -= Button1_Click;
             _Button1 = value;
-            withBlock = _Button1;
-            if (withBlock is object)
-                withBlock.Click += val;
+            if (_Button1 is not null)
+                _Button1.Click += Button1_Click;
         }
     }
 
@@ -148,14 +144,11 @@ public partial class Form2 : System.Windows.Forms.Form
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
         set
         {
-            EventHandler val = Button2_Click;
-            var withBlock = _Button2;
-            if (withBlock is object)
-                withBlock.Click -= val;
+            if (_Button2 is not null)
+                _Button2.Click -= Button2_Click;
             _Button2 = value;
-            withBlock = _Button2;
-            if (withBlock is object)
-                withBlock.Click += val;
+            if (_Button2 is not null)
+                _Button2.Click += Button2_Click;
         }
     }
 }

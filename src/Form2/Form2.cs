@@ -16,7 +16,7 @@ public partial class Form2 : System.Windows.Forms.Form
         if (!string.IsNullOrEmpty(TextBox1.Text))
         {
             System.Windows.Forms.Clipboard.SetText(TextBox1.Text, System.Windows.Forms.TextDataFormat.Text);
-            _ = System.Windows.Forms.MessageBox.Show("You have copied the HTML to your clipboard!");
+            System.Windows.Forms.MessageBox.Show("You have copied the HTML to your clipboard!");
         }
     }
 
@@ -25,10 +25,7 @@ public partial class Form2 : System.Windows.Forms.Form
         // Saves under the user's Documents in a "Contoso Apps" subfolder; CreateDirectory also
         // builds missing parent folders.
         string folder = Computer.FileSystem.SpecialDirectories.MyDocuments + @"\Contoso Apps" + @"\";
-        if (System.IO.Directory.Exists(folder))
-        {
-        }
-        else
+        if (!System.IO.Directory.Exists(folder))
         {
             System.IO.Directory.CreateDirectory(folder);
         }
