@@ -688,7 +688,7 @@ Public Class Form1
         ' The text box, possibly edited by hand, is the only source.
         nums = TextBox1.Text 'set nums to text in textbox1
         'Add a header
-        Dim holdingme As Integer = 0
+        Dim finished As Integer = 0
         Dim option1 As String
         ' The field name is taken from TextBox2 as typed and wrapped in Chr(34) quotes, so the
         ' same rule about double quotes holds for it. For example, the name Color gives <select
@@ -712,12 +712,12 @@ Public Class Form1
         soutput = soutput.Replace("^^^^", "^^")
         ' Each pass cuts at least the item and one caret off the front, so the string shrinks and
         ' the loop ends once no "^^" is left.
-        While holdingme = 0
+        While finished = 0
             If soutput.IndexOf("^^") = -1 Then
                 ' The closing tag is added only on the pass that finds no marker, so it always
                 ' comes after the last option.
                 output2 = output2 & "</select>"
-                holdingme = 1
+                finished = 1
             Else
                 ' option1 is everything before the first marker. For the first item it has no
                 ' leading caret; for later ones it has one.
